@@ -28,7 +28,7 @@ Public Class AppTests
     <Fact>
     Public Sub MainFormIsForm1ShowingFiveImages()
         CallProtected("OnCreateMainForm")
-        Dim form As Form1 = GetType(WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(My.Application)
+        Dim form As Form1 = CallProtected("get_MainForm")
         Assert.Equal(5, form.Controls.Count)
         Assert.All(form.Controls.Cast(Of PictureBox)(), Sub(picture) Assert.NotNull(picture.Image))
     End Sub
